@@ -87,8 +87,7 @@ Public Class Form1
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
-        Dim Author As String
-        Author = MsgBox("A small application to demonstrate the GRID method of Long Multiplication" & vbCrLf & vbCr & "by Alex Sample", MsgBoxStyle.Information, "LMGrid - GRID Method for Long Multiplication")
+        MsgBox("A small application to demonstrate the GRID method of Long Multiplication" & vbCrLf & vbCr & "by Alex Sample", MsgBoxStyle.Information, "LMGrid - GRID Method for Long Multiplication")
 
     End Sub
 
